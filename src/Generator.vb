@@ -12,7 +12,7 @@ Public Class Generator
     Private array As New TextBox()
     Private Property language As String
     ''' <summary>
-    ''' Holds a single double-quote character, used to wrap string elements.
+    ''' Holds a single double-quote character, used to wrap string and VB.net char elements.
     ''' </summary>
     Private symbole As String = """"
 
@@ -84,7 +84,7 @@ Public Class Generator
                     For i As Integer = 0 To arrays.Columns.Count - 1
 
                         Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Convert.ToString("'") & Name & "',")
+                        code.AppendText(symbole & Name & symbole & "c,")
 
                     Next i
                     code.AppendText("}")
@@ -211,6 +211,10 @@ Public Class Generator
     Private Sub copyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles copyToolStripMenuItem.Click
         ' Copies only the current selection in code, not its whole text.
         code.Copy()
+    End Sub
+
+    Private Sub exitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles exitToolStripMenuItem.Click
+        Close()
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
