@@ -103,7 +103,7 @@ Public Class Generator
                         code.AppendText(symbole & Name & symbole & ",")
                     Next i
 
-                    code.AppendText("}")
+                    code.AppendText("};")
 
                     code.Text = code.Text.Replace(",}", "}")
 
@@ -116,7 +116,7 @@ Public Class Generator
                         code.AppendText(Name & Convert.ToString(","))
                     Next i
 
-                    code.AppendText("}")
+                    code.AppendText("};")
 
                     code.Text = code.Text.Replace(",}", "}")
 
@@ -129,7 +129,7 @@ Public Class Generator
                         code.AppendText(Name & Convert.ToString(","))
                     Next i
 
-                    code.AppendText("}")
+                    code.AppendText("};")
 
                     code.Text = code.Text.Replace(",}", "}")
 
@@ -142,7 +142,7 @@ Public Class Generator
                         code.AppendText(Name & Convert.ToString(","))
                     Next i
 
-                    code.AppendText("}")
+                    code.AppendText("};")
 
                     code.Text = code.Text.Replace(",}", "}")
 
@@ -155,7 +155,7 @@ Public Class Generator
                         code.AppendText(Name & Convert.ToString(","))
                     Next i
 
-                    code.AppendText("}")
+                    code.AppendText("};")
 
                     code.Text = code.Text.Replace(",}", "}")
 
@@ -168,7 +168,7 @@ Public Class Generator
                         code.AppendText(Convert.ToString("'") & Name & "',")
                     Next i
 
-                    code.AppendText("}")
+                    code.AppendText("};")
 
                     code.Text = code.Text.Replace(",}", "}")
 

@@ -52,12 +52,12 @@ Public Class GeneratorTests
     End Sub
 
     <Theory>
-    <InlineData("C#", "string", "a", "b", "string[] letters = { ""a"",""b""}")>
-    <InlineData("C#", "integer", "1", "2", "int[] letters = { 1,2}")>
-    <InlineData("C#", "long", "1", "2", "long[] letters = { 1,2}")>
-    <InlineData("C#", "short", "1", "2", "short[] letters = { 1,2}")>
-    <InlineData("C#", "double", "1.5", "2", "double[] letters = { 1.5,2}")>
-    <InlineData("C#", "char", "a", "b", "char[]letters = { 'a','b'}")>
+    <InlineData("C#", "string", "a", "b", "string[] letters = { ""a"",""b""};")>
+    <InlineData("C#", "integer", "1", "2", "int[] letters = { 1,2};")>
+    <InlineData("C#", "long", "1", "2", "long[] letters = { 1,2};")>
+    <InlineData("C#", "short", "1", "2", "short[] letters = { 1,2};")>
+    <InlineData("C#", "double", "1.5", "2", "double[] letters = { 1.5,2};")>
+    <InlineData("C#", "char", "a", "b", "char[]letters = { 'a','b'};")>
     <InlineData("VB.net", "string", "a", "b", "dim letters as string() = {""a"",""b""}")>
     <InlineData("VB.net", "long", "1", "2", "dim letters as long() = {1,2}")>
     <InlineData("VB.net", "char", "a", "b", "dim letters as char() = {""a""c,""b""c}")>
