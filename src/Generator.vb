@@ -72,7 +72,7 @@ Public Class Generator
                     For i As Integer = 0 To arrays.Columns.Count - 1
 
                         Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & Convert.ToString(","))
+                        code.AppendText(Name & ",")
 
                     Next i
                     code.AppendText("}")
@@ -113,7 +113,7 @@ Public Class Generator
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
                         Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & Convert.ToString(","))
+                        code.AppendText(Name & ",")
                     Next i
 
                     code.AppendText("};")
@@ -126,7 +126,7 @@ Public Class Generator
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
                         Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & Convert.ToString(","))
+                        code.AppendText(Name & ",")
                     Next i
 
                     code.AppendText("};")
@@ -139,7 +139,7 @@ Public Class Generator
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
                         Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & Convert.ToString(","))
+                        code.AppendText(Name & ",")
                     Next i
 
                     code.AppendText("};")
@@ -152,7 +152,7 @@ Public Class Generator
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
                         Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & Convert.ToString(","))
+                        code.AppendText(Name & ",")
                     Next i
 
                     code.AppendText("};")
@@ -165,7 +165,7 @@ Public Class Generator
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
                         Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Convert.ToString("'") & Name & "',")
+                        code.AppendText("'" & Name & "',")
                     Next i
 
                     code.AppendText("};")
