@@ -54,8 +54,7 @@ Public Class Generator
 
                         ' A cell the user never edited has Value Nothing, so ToString throws. The
                         ' Catch below then shows a message and clears code.
-                        Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(symbole & Name & symbole & ",")
+                        code.AppendText(symbole & arrays.Rows(0).Cells(i).Value.ToString() & symbole & ",")
 
                     Next i
                     code.AppendText("}")
@@ -71,8 +70,7 @@ Public Class Generator
                     code.Text = "dim " & arrayName & " as " & arrayType & "() = {"
                     For i As Integer = 0 To arrays.Columns.Count - 1
 
-                        Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & ",")
+                        code.AppendText(arrays.Rows(0).Cells(i).Value.ToString() & ",")
 
                     Next i
                     code.AppendText("}")
@@ -83,8 +81,7 @@ Public Class Generator
                     code.Text = "dim " & arrayName & " as char() = {"
                     For i As Integer = 0 To arrays.Columns.Count - 1
 
-                        Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(symbole & Name & symbole & "c,")
+                        code.AppendText(symbole & arrays.Rows(0).Cells(i).Value.ToString() & symbole & "c,")
 
                     Next i
                     code.AppendText("}")
@@ -99,8 +96,7 @@ Public Class Generator
                     code.Text = "string[] " & arrayName & " = { "
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
-                        Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(symbole & Name & symbole & ",")
+                        code.AppendText(symbole & arrays.Rows(0).Cells(i).Value.ToString() & symbole & ",")
                     Next i
 
                     code.AppendText("};")
@@ -112,8 +108,7 @@ Public Class Generator
                     code.Text = "int[] " & arrayName & " = { "
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
-                        Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & ",")
+                        code.AppendText(arrays.Rows(0).Cells(i).Value.ToString() & ",")
                     Next i
 
                     code.AppendText("};")
@@ -125,8 +120,7 @@ Public Class Generator
                     code.Text = "long[] " & arrayName & " = { "
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
-                        Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & ",")
+                        code.AppendText(arrays.Rows(0).Cells(i).Value.ToString() & ",")
                     Next i
 
                     code.AppendText("};")
@@ -138,8 +132,7 @@ Public Class Generator
                     code.Text = "short[] " & arrayName & " = { "
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
-                        Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & ",")
+                        code.AppendText(arrays.Rows(0).Cells(i).Value.ToString() & ",")
                     Next i
 
                     code.AppendText("};")
@@ -151,8 +144,7 @@ Public Class Generator
                     code.Text = "double[] " & arrayName & " = { "
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
-                        Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText(Name & ",")
+                        code.AppendText(arrays.Rows(0).Cells(i).Value.ToString() & ",")
                     Next i
 
                     code.AppendText("};")
@@ -164,8 +156,7 @@ Public Class Generator
                     code.Text = "char[]" & arrayName & " = { "
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
-                        Dim Name As String = arrays.Rows(0).Cells(i).Value.ToString()
-                        code.AppendText("'" & Name & "',")
+                        code.AppendText("'" & arrays.Rows(0).Cells(i).Value.ToString() & "',")
                     Next i
 
                     code.AppendText("};")
