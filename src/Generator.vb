@@ -14,7 +14,7 @@ Public Class Generator
     ''' <summary>
     ''' Holds a single double-quote character, used to wrap string and VB.net char elements.
     ''' </summary>
-    Private symbole As String = """"
+    Private quote As String = """"
 
     Public Sub New()
         InitializeComponent()
@@ -54,7 +54,7 @@ Public Class Generator
 
                         ' A cell the user never edited has Value Nothing, so ToString throws. The
                         ' Catch below then shows a message and clears code.
-                        code.AppendText(symbole & arrays.Rows(0).Cells(i).Value.ToString() & symbole & ",")
+                        code.AppendText(quote & arrays.Rows(0).Cells(i).Value.ToString() & quote & ",")
 
                     Next i
                     code.AppendText("}")
@@ -81,7 +81,7 @@ Public Class Generator
                     code.Text = "dim " & arrayName & " as char() = {"
                     For i As Integer = 0 To arrays.Columns.Count - 1
 
-                        code.AppendText(symbole & arrays.Rows(0).Cells(i).Value.ToString() & symbole & "c,")
+                        code.AppendText(quote & arrays.Rows(0).Cells(i).Value.ToString() & quote & "c,")
 
                     Next i
                     code.AppendText("}")
@@ -96,7 +96,7 @@ Public Class Generator
                     code.Text = "string[] " & arrayName & " = { "
 
                     For i As Integer = 0 To arrays.Columns.Count - 1
-                        code.AppendText(symbole & arrays.Rows(0).Cells(i).Value.ToString() & symbole & ",")
+                        code.AppendText(quote & arrays.Rows(0).Cells(i).Value.ToString() & quote & ",")
                     Next i
 
                     code.AppendText("};")
